@@ -1,0 +1,4 @@
+Partial Class frmInput
+    Inherits System.Windows.Forms.Form
+
+End Class
