@@ -64,7 +64,7 @@ Partial Public Class frmInput
 
     End Sub
 
-    Private Sub frmInput_Load(sender As Object, e As EventArgs)
+    Private Sub frmInput_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Dim i As Integer = 0
 
