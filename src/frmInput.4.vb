@@ -18,7 +18,7 @@ Partial Public Class frmInput
             strData(0) = ""
             strData(1) = "サービス計画同意=" & Get_Value2CheckBox(chkDoui) '本文 20190801
             strData(2) = "最終診察日=#" & txtShinsatuDay.Value.ToString("yyyy/MM/dd") & "#" '20190801
-            strData(3) = "記入日=#" & txtShinsatuDay.Value.ToString("yyyy/MM/dd") & "#" '20190801
+            strData(3) = "記入日=#" & txtInputDay.Value.ToString("yyyy/MM/dd") & "#" '20190801
             strData(4) = "意見書作成初回=" & Get_Value2CheckBox(chkSyokai)
             If txtJikyuNumber.Text.Length > 0 Then strData(5) = "受給者番号='" & Replace(txtJikyuNumber.Text, "'", "''") & "'" Else strData(5) = "受給者番号= NULL"
             strData(6) = "他科受診無=" & Get_Value2CheckBox(chkTakaNashi)

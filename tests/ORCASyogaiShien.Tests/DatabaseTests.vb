@@ -1,0 +1,157 @@
+' Search, edit, save, phrase picker, delete and backup (J2, J4, J5, J7, J8, J10) on a database made
+' from the shipped schema, and the Access SQL rules they rest on.
+Public Class DatabaseTests
+
+    Public Sub New()
+        NewDatabase()
+        AddOpinion("101", "山田 太郎", "男", "1950/04/01", "2026/12/01", "ヤマダ タロウ",
+                   "サービス計画同意=1,最終診察日=#2026/11/30#,傷病名1='高血圧症',傷病名1開始日='H27/4/1',症状としての安定性='安定',利き腕=1,身長=170.5")
+        AddOpinion("101", "山田 太郎", "男", "1950/04/01", "2026/12/10", "ヤマダ タロウ", "症状としての安定性='不安定'")
+        AddOpinion("102", "佐藤 花子", "女", "1992/08/15", "2026/12/10", "サトウ ハナコ", "症状としての安定性='不安定'")
+    End Sub
+
+    Private Shared Function GridColumn(ByVal f As frmMain, ByVal intColumn As Integer) As String()
+        Return f.dgvData.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(intColumn).Value.ToString).ToArray
+    End Function
+
+    <Fact>
+    Public Sub Search_by_number_or_entry_date_in_either_order()
+        Using f As frmMain = StartMain()
+            f.txtSCode.Text = "101"
+            f.chkJyogai.Checked = True
+            f.optSort2.Checked = True
+            Raise(f, "cmdSearch_Click")
+            Assert.Equal({"2026/12/01", "2026/12/10"}, GridColumn(f, 4))
+            Assert.Equal("S25/04/01", f.dgvData.Rows(0).Cells(3).Value)
+            Assert.Equal("検索結果  2件", f.GroupBox2.Text)
+
+            f.txtSCode.Text = ""
+            f.chkJyogai.Checked = False
+            f.txtInputDay.Value = #12/10/2026#
+            f.optSort1.Checked = True
+            Raise(f, "cmdSearch_Click")
+            Assert.Equal({"サトウ ハナコ", "ヤマダ タロウ"}, GridColumn(f, 5))
+
+            f.txtSCode.Text = "103"
+            Raise(f, "cmdSearch_Click")
+            Assert.Equal("検索結果  0件", f.GroupBox2.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Edit_shows_the_stored_opinion_and_save_stores_the_changes()
+        SelectOpinion("101", "山田 太郎", "男", "S25/04/01", "2026/12/01", "ヤマダ タロウ")
+        intNewData = 0
+        Using f As New frmInput
+            f.Show()
+            Assert.Equal({"101", "山田 太郎", "男", "S25/04/01", "ヤマダ タロウ"}, {f.lbCode.Text, f.lbName.Text, f.lbSex.Text, f.lbBirth.Text, f.lbKana.Text})
+            Assert.True(f.chkDoui.Checked)
+            Assert.True(f.optKikiudeR.Checked)
+            Assert.Equal(#11/30/2026#, f.txtShinsatuDay.Value)
+            Assert.Equal({"高血圧症", "2015/04/01", "安定", "170.5"}, {f.txtByomei1.Text, f.txtByomeiDay1.Text, f.txtAntei.Text, f.txtShintyo.Text})
+
+            f.txtAntei.Text = "やや安定"
+            f.chkNaika.Checked = True
+            f.txtInputDay.Value = #12/2/2026#
+            Using answerer As New DialogAnswerer(DialogAnswerer.OK)
+                Raise(f, "cmdSave_Click")
+                Assert.Equal({"保存しました。"}, answerer.Messages)
+            End Using
+        End Using
+        Assert.Equal(0, Execute_Query_OleDB("SELECT * FROM 発行情報 WHERE 患者番号='101' AND 記入日=#2026/12/02#", 1))
+        Assert.True(OledbDataRdr.Read())
+        Assert.Equal({"やや安定", "1", "1"}, {OledbDataRdr("症状としての安定性"), OledbDataRdr("他科内科").ToString, OledbDataRdr("サービス計画同意").ToString})
+    End Sub
+
+    <Fact>
+    Public Sub Save_with_a_date_that_is_no_date_warns_and_stores_nothing()
+        SelectOpinion("101", "山田 太郎", "男", "S25/04/01", "2026/12/01", "ヤマダ タロウ")
+        intNewData = 0
+        Using f As New frmInput
+            f.Show()
+            f.txtByomeiDay1.Text = "abc"
+            f.txtAntei.Text = "変更"
+            Using answerer As New DialogAnswerer(DialogAnswerer.OK, DialogAnswerer.OK)
+                Raise(f, "cmdSave_Click")
+                Assert.Equal("病名１の開始日は、正しい日付形式で指定して下さい。", answerer.Messages(0))
+                Assert.StartsWith("エラー発生で保存できませんでした。", answerer.Messages(1))
+            End Using
+            Assert.True(f.Visible)
+        End Using
+        Execute_Query_OleDB("SELECT 症状としての安定性 FROM 発行情報 WHERE 記入日=#2026/12/01#", 1)
+        OledbDataRdr.Read()
+        Assert.Equal("安定", OledbDataRdr("症状としての安定性"))
+    End Sub
+
+    <Fact>
+    Public Sub Phrase_picker_lists_earlier_entries_most_frequent_first()
+        strSearchInputData_sql = "症状としての安定性"
+        strResultInputData = ""
+        Using f As New frmInputSearch
+            f.Show()
+            Assert.Equal({"不安定", "安定"}, f.dgvData.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(0).Value.ToString))
+            Assert.Equal("検索結果  2件", f.GroupBox1.Text)
+            Raise(f, "cmdTenki_Click")
+        End Using
+        Assert.Equal("不安定", strResultInputData)
+    End Sub
+
+    <Fact>
+    Public Sub Delete_asks_and_removes_the_row_from_grid_and_database()
+        Using f As frmMain = StartMain()
+            f.txtSCode.Text = "101"
+            f.chkJyogai.Checked = True
+            Raise(f, "cmdSearch_Click")
+            Using New DialogAnswerer(DialogAnswerer.No)
+                Raise(f, "cmdDelete_Click")
+            End Using
+            Assert.Equal(2, f.dgvData.Rows.Count)
+            Using answerer As New DialogAnswerer(DialogAnswerer.Yes, DialogAnswerer.OK)
+                Raise(f, "cmdDelete_Click")
+                Assert.Equal("削除しました。", answerer.Messages(1))
+            End Using
+            Assert.Equal(1, f.dgvData.Rows.Count)
+            Raise(f, "cmdSearch_Click")
+            Assert.Equal({"2026/12/10"}, GridColumn(f, 4))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Backup_copy_opens_as_the_same_data()
+        Dim strCopy As String = Path.Combine(Path.GetTempPath(), Get_Yobi_Alph(#12/14/2026#) & "-ORCA_SyogaiShien.accdb")
+        Assert.Equal("Mon-ORCA_SyogaiShien.accdb", Path.GetFileName(strCopy))
+        Assert.Equal(0, File_Copy(Get_AppPath2() & "\ORCA_SyogaiShien.accdb", strCopy))
+        Assert.NotEqual(0, File_Copy(Get_AppPath2() & "\none.accdb", strCopy))
+        DB_Close_ACCESS2010()
+        strConnectionStringAccess2010 = Create_Connection_Access2010(strCopy, "")
+        DB_Open_ACCESS2010()
+        Execute_Query_OleDB("SELECT 患者番号 FROM 発行情報 WHERE 患者番号='102'", 1)
+        Assert.True(OledbDataRdr.Read())
+        DB_Close_ACCESS2010()
+    End Sub
+
+    <Fact>
+    Public Sub Date_literals_in_each_form_meet_in_where()
+        AddOpinion("104", "era", "男", "S60/01/02", "R08/12/03", "A")
+        AddOpinion("105", "dash", "男", "1985-01-02", "2026-12-03", "B")
+        Assert.Equal(0, Execute_Query_OleDB("SELECT * FROM 発行情報 WHERE 記入日=#2026/12/03# AND 生年月日=#S60/1/2# ORDER BY 患者番号", 1))
+        Assert.True(OledbDataRdr.Read())
+        Assert.Equal("104", OledbDataRdr("患者番号"))
+        Assert.Equal(#1/2/1985#, OledbDataRdr("生年月日"))
+        Assert.True(OledbDataRdr.Read())
+        Assert.Equal("105", OledbDataRdr("患者番号"))
+    End Sub
+
+    <Fact>
+    Public Sub Date_column_turns_date_text_into_a_date_and_refuses_other_text()
+        Assert.Equal(0, Execute_Query_OleDB("UPDATE 発行情報 SET 入院歴1開始日='2020/4/1',入院歴1終了日=NULL WHERE 患者番号='102'", 0))
+        Assert.Equal(-1, Execute_Query_OleDB("UPDATE 発行情報 SET 入院歴1開始日='4月頃' WHERE 患者番号='102'", 0))
+        Assert.NotEmpty(OledbDataErrorMsg)
+        Execute_Query_OleDB("SELECT * FROM 発行情報 WHERE 患者番号='102'", 1)
+        OledbDataRdr.Read()
+        Assert.Equal(#4/1/2020#, OledbDataRdr("入院歴1開始日"))
+        Assert.IsType(Of DBNull)(OledbDataRdr("入院歴1終了日"))
+        Assert.IsType(Of DBNull)(OledbDataRdr("郵便番号"))
+    End Sub
+
+End Class
