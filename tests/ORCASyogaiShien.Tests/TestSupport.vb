@@ -24,6 +24,8 @@ Friend Class DialogAnswerer
     End Sub
 
     Private Sub Answer(sender As Object, e As EventArgs)
+        ' A tick inside Application.DoEvents comes while a dialog is still loading its rows.
+        If New Diagnostics.StackTrace().GetFrames().Any(Function(frame) frame.GetMethod.Name = "DoEvents") Then Return
         Dim dialog As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Modal AndAlso f.Visible AndAlso Not answered.Contains(f))
         If dialog Is Nothing Then Return
         answered.Add(dialog)
