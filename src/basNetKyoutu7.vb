@@ -35,18 +35,20 @@ Module basNetKyoutu7
         Return New List(Of String)
     End Function
 
-    'INIファイルの [セクション] 行とキー行の位置を探す（無ければ -1）
-    Private Sub Find_IniKey(ByVal lines As List(Of String), ByVal strSection As String, ByVal strKey As String, ByRef intSection As Integer, ByRef intKey As Integer)
+    'INIファイルの [セクション] 行、キー行、セクション最後の行の位置を探す（無ければ -1）
+    Private Sub Find_IniKey(ByVal lines As List(Of String), ByVal strSection As String, ByVal strKey As String, ByRef intSection As Integer, ByRef intKey As Integer, Optional ByRef intLast As Integer = -1)
         Dim strLine As String
         intSection = -1
         intKey = -1
+        intLast = -1
         For i As Integer = 0 To lines.Count - 1
             strLine = lines(i).Trim
             If strLine.StartsWith("[") AndAlso strLine.EndsWith("]") Then
                 If intSection >= 0 Then Exit For
                 If String.Compare(strLine.Substring(1, strLine.Length - 2).Trim, strSection, True) = 0 Then intSection = i
-            ElseIf intSection >= 0 AndAlso strLine.Contains("=") Then
-                If String.Compare(strLine.Substring(0, strLine.IndexOf("=")).Trim, strKey, True) = 0 Then
+            ElseIf intSection >= 0 AndAlso strLine.Length > 0 Then
+                intLast = i
+                If strLine.Contains("=") AndAlso String.Compare(strLine.Substring(0, strLine.IndexOf("=")).Trim, strKey, True) = 0 Then
                     intKey = i
                     Exit For
                 End If
@@ -73,15 +75,15 @@ Module basNetKyoutu7
     'INIファイルに値を書く（ファイル・セクション・キーが無ければ作る）。成功で 0 以外を返す
     Public Function WritePrivateProfileString(ByVal lpAppName As String, ByVal lpKeyName As String, ByVal lpString As String, ByVal lpFileName As String) As Integer
         Dim lines As List(Of String) = Read_IniLines(lpFileName)
-        Dim intSection, intKey As Integer
+        Dim intSection, intKey, intLast As Integer
         Dim strLine As String = lpKeyName & "=" & lpString
 
         Try
-            Find_IniKey(lines, lpAppName, lpKeyName, intSection, intKey)
+            Find_IniKey(lines, lpAppName, lpKeyName, intSection, intKey, intLast)
             If intKey >= 0 Then
                 lines(intKey) = strLine
             ElseIf intSection >= 0 Then
-                lines.Insert(intSection + 1, strLine)
+                lines.Insert(Math.Max(intSection, intLast) + 1, strLine)
             Else
                 lines.Add("[" & lpAppName & "]")
                 lines.Add(strLine)
