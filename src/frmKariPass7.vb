@@ -6,7 +6,7 @@ Public Class frmKariPass7
     ''' <summary>
     ''' 試用期間の残り日数：開始日当日は intFreeDay 日、最終日は 1 日、その翌日からは 0 以下
     ''' </summary>
-    Public Shared Function Get_NokoriDay(ByVal dtStart As Date, ByVal dtToday As Date) As Integer
+    Private Shared Function Get_NokoriDay(ByVal dtStart As Date, ByVal dtToday As Date) As Integer
         Return Math.Min(intFreeDay, intFreeDay - (dtToday.Date - dtStart.Date).Days)
     End Function
 

@@ -25,11 +25,19 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub Trial_days_left_end_after_the_last_day()
+    Public Sub Later_start_counts_from_the_first_start_and_ends_after_the_last_day()
         intFreeDay = 20
-        Assert.Equal(20, frmKariPass7.Get_NokoriDay(#12/1/2026#, #12/1/2026#))
-        Assert.Equal(1, frmKariPass7.Get_NokoriDay(#12/1/2026#, #12/20/2026#))
-        Assert.Equal(0, frmKariPass7.Get_NokoriDay(#12/1/2026#, #12/21/2026#))
+        WritePrivateProfileString("Trial", "StartDay", Date.Today.AddDays(-19).ToString("yyyy/MM/dd"), IniFile)
+        Using f As New frmKariPass7
+            f.Show()
+            Assert.Contains("残りは 1 日", f.lbNokori.Text)
+            Assert.True(f.cmdTrial.Enabled)
+        End Using
+        WritePrivateProfileString("Trial", "StartDay", Date.Today.AddDays(-20).ToString("yyyy/MM/dd"), IniFile)
+        Using f As New frmKariPass7
+            f.Show()
+            Assert.False(f.cmdTrial.Enabled)
+        End Using
     End Sub
 
     <Fact>
