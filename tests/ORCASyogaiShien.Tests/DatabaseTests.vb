@@ -84,16 +84,29 @@ Public Class DatabaseTests
     End Sub
 
     <Fact>
-    Public Sub Phrase_picker_lists_earlier_entries_most_frequent_first()
-        strSearchInputData_sql = "症状としての安定性"
-        strResultInputData = ""
-        Using f As New frmInputSearch
+    Public Sub Phrase_picker_lists_earlier_entries_most_frequent_first_and_copies_the_pick()
+        SelectOpinion("102", "佐藤 花子", "女", "H04/08/15", "2026/12/10", "サトウ ハナコ")
+        intNewData = 0
+        Dim rows As String() = Nothing
+        Dim strTitle As String = ""
+        Using f As New frmInput
             f.Show()
-            Assert.Equal({"不安定", "安定"}, f.dgvData.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(0).Value.ToString))
-            Assert.Equal("検索結果  2件", f.GroupBox1.Text)
-            Raise(f, "cmdTenki_Click")
+            Using New DialogAnswerer(Sub(d)
+                                         Dim search As frmInputSearch = CType(d, frmInputSearch)
+                                         rows = search.dgvData.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(0).Value.ToString).ToArray
+                                         strTitle = search.GroupBox1.Text
+                                         search.dgvData.CurrentCell = search.dgvData.Rows(1).Cells(0)
+                                         Raise(search, "cmdTenki_Click")
+                                     End Sub,
+                                     Sub(d) Raise(d, "cmdCancel_Click"))
+                Raise(f, "txtAntei_DoubleClick")
+                Assert.Equal({"不安定", "安定"}, rows)
+                Assert.Equal("検索結果  2件", strTitle)
+                Assert.Equal("安定", f.txtAntei.Text)
+                Raise(f, "txtAntei_DoubleClick")
+                Assert.Equal("安定", f.txtAntei.Text)
+            End Using
         End Using
-        Assert.Equal("不安定", strResultInputData)
     End Sub
 
     <Fact>
