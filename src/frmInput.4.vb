@@ -220,6 +220,7 @@ Partial Public Class frmInput
             '------------------------------------------------------------
             If R = 0 Then
                 strConUpdate = ""
+                strEndUpdate = " WHERE 患者番号='" & strNowkanjyaCode & "' AND 記入日=#" & txtInputDay.Value.ToString("yyyy/MM/dd") & "#" 'the first part may have moved 記入日
                 strFixUpdate = "UPDATE 発行情報 SET " & strData(100)
                 intIndex = 101
                 Do Until intIndex > 158

@@ -52,6 +52,7 @@ Public Class DatabaseTests
 
             f.txtAntei.Text = "やや安定"
             f.chkNaika.Checked = True
+            f.cmbDoctor.Text = "緑川 一郎"
             f.txtInputDay.Value = #12/2/2026#
             Using answerer As New DialogAnswerer(DialogAnswerer.OK)
                 Raise(f, "cmdSave_Click")
@@ -60,7 +61,7 @@ Public Class DatabaseTests
         End Using
         Assert.Equal(0, Execute_Query_OleDB("SELECT * FROM 発行情報 WHERE 患者番号='101' AND 記入日=#2026/12/02#", 1))
         Assert.True(OledbDataRdr.Read())
-        Assert.Equal({"やや安定", "1", "1"}, {OledbDataRdr("症状としての安定性"), OledbDataRdr("他科内科").ToString, OledbDataRdr("サービス計画同意").ToString})
+        Assert.Equal({"やや安定", "1", "1", "緑川 一郎"}, {OledbDataRdr("症状としての安定性"), OledbDataRdr("他科内科").ToString, OledbDataRdr("サービス計画同意").ToString, OledbDataRdr("医師名")})
     End Sub
 
     <Fact>
