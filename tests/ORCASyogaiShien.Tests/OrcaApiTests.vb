@@ -7,6 +7,7 @@ Public Class OrcaApiTests
         NewDatabase()
         strORCA_HOST = "localhost"
         strORCA_PORT = "18000"
+        Put_Sys_ORCAAPI()   ' the main window reads the server from the ini when it starts
     End Sub
 
     <Fact>
