@@ -9,7 +9,6 @@ Imports Mono.Data.Sqlite
 Namespace Global.System.Data.OleDb
 
     Public Class OleDbConnection
-        Implements IDisposable
 
         Private ReadOnly strDataSource As String
         Friend Sqlite As SqliteConnection
@@ -47,10 +46,6 @@ Namespace Global.System.Data.OleDb
 
         Public Sub Close()
             If Sqlite IsNot Nothing Then Sqlite.Close()
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            Close()
         End Sub
     End Class
 
@@ -163,7 +158,6 @@ Namespace Global.System.Data.OleDb
     End Class
 
     Public Class OleDbDataReader
-        Implements IDisposable
 
         Private ReadOnly rdr As SqliteDataReader
         Private ReadOnly cmd As SqliteCommand
@@ -205,10 +199,6 @@ Namespace Global.System.Data.OleDb
         Public Sub Close()
             rdr.Close()
             cmd.Dispose()
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            Close()
         End Sub
     End Class
 

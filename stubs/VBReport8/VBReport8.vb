@@ -49,12 +49,7 @@ Namespace AdvanceSoftware.VBReport8
     End Class
 
     Public Class ReportDocument
-        Public ReadOnly Property Name As String
         Public ReadOnly Property Pages As New List(Of ReportPage)
-
-        Friend Sub New(ByVal strName As String)
-            Name = strName
-        End Sub
     End Class
 
     Public Class CellReport
@@ -114,7 +109,7 @@ Namespace AdvanceSoftware.VBReport8
             End Sub
 
             Public Sub Start(ByVal strName As String)
-                owner.openDocument = New ReportDocument(strName)
+                owner.openDocument = New ReportDocument
                 owner.documents(strName) = owner.openDocument
             End Sub
 
