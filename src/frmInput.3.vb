@@ -560,7 +560,7 @@ Partial Public Class frmInput
                             chkIryo12.Checked = True
                         End If
 
-                        If OledbDataRdr("特別導尿").ToString.Trim = "1" Then
+                        If OledbDataRdr("特別褥瘡").ToString.Trim = "1" Then
                             chkIryo13.Checked = True
                         End If
 

@@ -6,7 +6,7 @@ Partial Public Class frmInput
     ''' </summary>
     Private Function Update_Data() As Integer
         Dim R As Integer
-        Dim strData(160) As String
+        Dim strData(161) As String
         Dim ret As Integer = 0
         Dim strUpd As String = ""
         Dim intIndex As Integer = 0
@@ -106,9 +106,9 @@ Partial Public Class frmInput
             If txtKansetuBui.Text.Length > 0 Then strData(61) = "関節その他部位='" & Replace(txtKansetuBui.Text, "'", "''") & "'" Else strData(61) = "関節その他部位=NULL"
             strData(62) = "関節その他=" & Get_Values_OptButton(optKansetuOther1, optKansetuOther2, optKansetuOther3)
             strData(63) = "関節痛み有無=" & Get_Value2CheckBox(chkKansetuItami)
-            If txtKansetuItamiBui.Text.Length > 0 Then strData(61) = "関節痛み部位='" & Replace(txtKansetuItamiBui.Text, "'", "''") & "'" Else strData(61) = "関節痛み部位=NULL"
-            strData(62) = "関節痛み程度=" & Get_Values_OptButton(optKansetuItami1, optKansetuItami2, optKansetuItami3)
-            strData(63) = "関節痛み6ヶ月=" & Get_Values_OptButton(optKansetuItamiKeika1, optKansetuItamiKeika2, optKansetuItamiKeika3)
+            If txtKansetuItamiBui.Text.Length > 0 Then strData(159) = "関節痛み部位='" & Replace(txtKansetuItamiBui.Text, "'", "''") & "'" Else strData(159) = "関節痛み部位=NULL"
+            strData(160) = "関節痛み程度=" & Get_Values_OptButton(optKansetuItami1, optKansetuItami2, optKansetuItami3)
+            strData(161) = "関節痛み6ヶ月=" & Get_Values_OptButton(optKansetuItamiKeika1, optKansetuItamiKeika2, optKansetuItamiKeika3)
             strData(64) = "失調の有無=" & Get_Value2CheckBox(chkShittyo)
             strData(65) = "失調上肢右=" & Get_Values_OptButton(optShittyoRU1, optShittyoRU2, optShittyoRU3)
             strData(66) = "失調上肢左=" & Get_Values_OptButton(optShittyoLU1, optShittyoLU2, optShittyoLU3)
@@ -223,7 +223,7 @@ Partial Public Class frmInput
                 strEndUpdate = " WHERE 患者番号='" & strNowkanjyaCode & "' AND 記入日=#" & txtInputDay.Value.ToString("yyyy/MM/dd") & "#" 'the first part may have moved 記入日
                 strFixUpdate = "UPDATE 発行情報 SET " & strData(100)
                 intIndex = 101
-                Do Until intIndex > 158
+                Do Until intIndex > 161
                     strConUpdate = strConUpdate & "," & strData(intIndex)
                     intIndex = intIndex + 1
                 Loop

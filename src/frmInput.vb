@@ -27,8 +27,8 @@ Partial Public Class frmInput
 
         ' The diagnosis dialog returns up to three entries in slots 1 to 3 of the shared arrays. A
         ' slot with an empty name leaves that box and its date unchanged, so an import never
-        ' blanks an earlier entry. Each array slot must hold a string, since Length is read
-        ' without a check.
+        ' blanks an earlier entry. Each array slot holds a string, since the dialog clears them
+        ' when it opens.
         If strWByomei(1).Length > 0 Then
             txtByomei1.Text = strWByomei(1)
             txtByomeiDay1.Text = strWByomeiDay(1)
@@ -51,6 +51,8 @@ Partial Public Class frmInput
         Dim i As Integer = 0
 
         i = Check_Data()
+        ' A malformed date has shown its warning: nothing is stored and the form stays open.
+        If i <> 0 Then Exit Sub
 
         If intNewData = 1 Then
             i = Add_Data()

@@ -95,6 +95,13 @@ Public Class frmORCAByomeiAPI
 
         Dim intRtn As Integer = 0
         Dim strResultCode As String = ""
+        Dim i As Integer = 0
+
+        ' Cleared as キャンセル clears them, so that closing the dialog any other way hands nothing on.
+        For i = 1 To 3
+            strWByomei(i) = ""
+            strWByomeiDay(i) = ""
+        Next
 
         Me.Icon = frmMain.Icon
 

@@ -66,22 +66,61 @@ Public Class DatabaseTests
 
     <Fact>
     Public Sub Save_with_a_date_that_is_no_date_warns_and_stores_nothing()
-        SelectOpinion("101", "山田 太郎", "男", "S25/04/01", "2026/12/01", "ヤマダ タロウ")
-        intNewData = 0
-        Using f As New frmInput
-            f.Show()
-            f.txtByomeiDay1.Text = "abc"
-            f.txtAntei.Text = "変更"
-            Using answerer As New DialogAnswerer(DialogAnswerer.OK, DialogAnswerer.OK)
-                Raise(f, "cmdSave_Click")
-                Assert.Equal("病名１の開始日は、正しい日付形式で指定して下さい。", answerer.Messages(0))
-                Assert.StartsWith("エラー発生で保存できませんでした。", answerer.Messages(1))
+        For Each strCode As String In {"101", "103"}   ' an opened opinion, then a new one
+            SelectOpinion(strCode, "山田 太郎", "男", "S25/04/01", "2026/12/01", "ヤマダ タロウ")
+            intNewData = If(strCode = "103", 1, 0)
+            Using f As New frmInput
+                f.Show()
+                f.txtByomeiDay1.Text = "abc"
+                f.txtAntei.Text = "変更"
+                Using answerer As New DialogAnswerer(DialogAnswerer.OK, DialogAnswerer.OK)
+                    Raise(f, "cmdSave_Click")
+                    Assert.Equal({"病名１の開始日は、正しい日付形式で指定して下さい。"}, answerer.Messages)
+                End Using
+                Assert.True(f.Visible)
             End Using
-            Assert.True(f.Visible)
-        End Using
+        Next
         Execute_Query_OleDB("SELECT 症状としての安定性 FROM 発行情報 WHERE 記入日=#2026/12/01#", 1)
         OledbDataRdr.Read()
         Assert.Equal("安定", OledbDataRdr("症状としての安定性"))
+        Execute_Query_OleDB("SELECT * FROM 発行情報 WHERE 患者番号='103'", 1)
+        Assert.False(OledbDataRdr.Read())
+    End Sub
+
+    <Fact>
+    Public Sub Joint_contracture_and_joint_pain_are_both_stored_and_shown_again()
+        SelectOpinion("102", "佐藤 花子", "女", "H04/08/15", "2026/12/10", "サトウ ハナコ")
+        intNewData = 0
+        Using f As New frmInput
+            f.Show()
+            f.txtKansetuBui.Text = "手指"
+            f.optKansetuOther2.Checked = True
+            f.txtKansetuItamiBui.Text = "腰"
+            f.optKansetuItami3.Checked = True
+            f.optKansetuItamiKeika1.Checked = True
+            Using New DialogAnswerer(DialogAnswerer.OK)
+                Raise(f, "cmdSave_Click")
+            End Using
+        End Using
+        Execute_Query_OleDB("SELECT * FROM 発行情報 WHERE 患者番号='102'", 1)
+        OledbDataRdr.Read()
+        Assert.Equal({"手指", "2", "0", "腰", "3", "1"}, {"関節その他部位", "関節その他", "関節痛み有無", "関節痛み部位", "関節痛み程度", "関節痛み6ヶ月"}.Select(Function(c) OledbDataRdr(c).ToString))
+        Using f As New frmInput
+            f.Show()
+            Assert.Equal({"手指", "腰"}, {f.txtKansetuBui.Text, f.txtKansetuItamiBui.Text})
+            Assert.True(f.optKansetuOther2.Checked AndAlso f.optKansetuItami3.Checked AndAlso f.optKansetuItamiKeika1.Checked)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Pressure_sore_care_is_shown_from_its_own_column()
+        Execute_Query_OleDB("UPDATE 発行情報 SET 特別導尿=1,特別褥瘡=0 WHERE 患者番号='102'", 0)
+        SelectOpinion("102", "佐藤 花子", "女", "H04/08/15", "2026/12/10", "サトウ ハナコ")
+        intNewData = 0
+        Using f As New frmInput
+            f.Show()
+            Assert.Equal({True, False}, {f.chkIryo11.Checked, f.chkIryo13.Checked})
+        End Using
     End Sub
 
     <Fact>

@@ -81,10 +81,15 @@ Public Class OrcaApiTests
             Assert.Equal("患者傷病名  3件", strTitle)
             Assert.Equal({"脳梗塞後遺症", "2019-06-10", ""}, {f.txtByomei1.Text, f.txtByomeiDay1.Text, f.txtByomei2.Text})
 
+            f.txtByomei1.Text = "高血圧症"
+            Using New DialogAnswerer(Sub(d) d.Close())   ' the title bar's close button
+                Raise(f, "cmdORCAByomei_Click")
+            End Using
+            Assert.Equal("高血圧症", f.txtByomei1.Text)
             Using New DialogAnswerer(Sub(d) Raise(d, "cmdCancel_Click"))
                 Raise(f, "cmdORCAByomei_Click")
             End Using
-            Assert.Equal("脳梗塞後遺症", f.txtByomei1.Text)
+            Assert.Equal("高血圧症", f.txtByomei1.Text)
         End Using
     End Sub
 
