@@ -184,7 +184,7 @@ Module basAdodotnet_Access
             If intRetFlag = 0 Then
                 wRet = OledbCmd2.ExecuteNonQuery()
             Else
-                OledbDataRdr = OledbCmd2.ExecuteReader
+                OledbDataRdr2 = OledbCmd2.ExecuteReader
             End If
 
             OledbCmd2.Dispose() '<--これが C11 000 Command Close のエラーの原因か？

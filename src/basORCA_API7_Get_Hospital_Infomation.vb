@@ -50,8 +50,6 @@ Module basORCA_API7_Get_Hospital_Infomation
 
 			WResp = DirectCast(WReq.GetResponse(), HttpWebResponse)
 
-			intRet = Write_LogData("API送信結果（医療機関取得）:", strWResponse)
-
 		Catch ex As Exception
 			MessageBox.Show(ex.Message, "エラー発生",
 							MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -65,6 +63,8 @@ Module basORCA_API7_Get_Hospital_Infomation
 				Dim sr As New StreamReader(Hospital_Response_Stream)
 
 				Dim strSrBufferAll As String = sr.ReadToEnd
+				sr.Close()
+				intRet = Write_LogData("API送信結果（医療機関取得）:", strSrBufferAll)
 
 				strHospitalAddress = ""
 				strHospitalName = ""
@@ -78,9 +78,10 @@ Module basORCA_API7_Get_Hospital_Infomation
 				strWKey1 = strSrBufferAll.Substring(intPose + strWKey2.Length + 9, 2)
 				If strWKey1 = "00" Then
 					intRet = Set_ORCA_HospitalData(strSrBufferAll)
+					strWResponse = "OK"
+				Else
+					strWResponse = "NG"
 				End If
-
-				strWResponse = "OK"
 			Else
 				strWResponse = "NG"
 			End If
@@ -139,8 +140,6 @@ Module basORCA_API7_Get_Hospital_Infomation
 
 			WResp = DirectCast(WReq.GetResponse(), HttpWebResponse)
 
-			intRet = Write_LogData("API送信結果（医療機関取得）:", strWResponse)
-
 		Catch ex As Exception
 			strWResponse = "ERROR"
 			Return strWResponse
@@ -153,6 +152,8 @@ Module basORCA_API7_Get_Hospital_Infomation
 				Dim sr As New StreamReader(Hospital_Response_Stream)
 
 				Dim strSrBufferAll As String = sr.ReadToEnd
+				sr.Close()
+				intRet = Write_LogData("API送信結果（医療機関取得）:", strSrBufferAll)
 
 				strHospitalAddress = ""
 				strHospitalName = ""
@@ -166,10 +167,10 @@ Module basORCA_API7_Get_Hospital_Infomation
 				strWKey1 = strSrBufferAll.Substring(intPose + strWKey2.Length + 9, 2)
 				If strWKey1 = "00" Then
 					intRet = Set_ORCA_HospitalData(strSrBufferAll)
+					strWResponse = "OK"
 				Else
 					strWResponse = "NG"
 				End If
-				strWResponse = "OK"
 			Else
 				strWResponse = "NG"
 			End If

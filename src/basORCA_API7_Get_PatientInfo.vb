@@ -28,6 +28,7 @@ Module basORCA_API7_Get_PatientInfo
 			Thread.Sleep(10)
 
 			strRes = resReader.ReadToEnd()
+			resReader.Close()
 			intRet = Write_LogData("API送信結果（患者取得）:" & strWCode, strRes)
 
 		Catch ex As Exception
@@ -76,6 +77,7 @@ Module basORCA_API7_Get_PatientInfo
 			Threading.Thread.Sleep(1000)
 
 			strRes = resReader.ReadToEnd()
+			resReader.Close()
 			intRet = Write_LogData("API送信結果（患者取得）:" & strWCode, strRes)
 
 		Catch ex As Exception

@@ -53,8 +53,6 @@ Module basORCA_API7_Get_patient_Byomei
             iAPIStatus = Write_LogData("API送信（患者病名情報取得）:", strURL)
             System.Threading.Thread.Sleep(1000)
             objWeb = CType(objReq.GetResponse, HttpWebResponse)
-
-            iAPIStatus = Write_LogData("API送信結果（患者病名情報取得）:", strAPIResult)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "エラー発生", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Return "ERROR1"
@@ -66,6 +64,8 @@ Module basORCA_API7_Get_patient_Byomei
                 Dim resStream As Stream = objWeb.GetResponseStream
                 Dim sr As StreamReader = New StreamReader(resStream)
                 Dim strWResult1 As String = sr.ReadToEnd
+                sr.Close()
+                iAPIStatus = Write_LogData("API送信結果（患者病名情報取得）:", strWResult1)
                 Debug.Print(strWResult1)
                 intPatientByomeiCount = 0
                 For intRecNum = 1 To 50
@@ -147,8 +147,6 @@ Module basORCA_API7_Get_patient_Byomei
             stream.Close()
             System.Threading.Thread.Sleep(1000)
             objWeb = CType(objReq.GetResponse, HttpWebResponse)
-
-            iAPIStatus = Write_LogData("API送信結果（患者取得）:", strAPIResult)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "エラー発生", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End Try
@@ -159,6 +157,8 @@ Module basORCA_API7_Get_patient_Byomei
                 Dim resStream As Stream = objWeb.GetResponseStream
                 Dim sr As StreamReader = New StreamReader(resStream)
                 Dim strWResult1 As String = sr.ReadToEnd
+                sr.Close()
+                iAPIStatus = Write_LogData("API送信結果（患者取得）:", strWResult1)
                 intPatientByomeiCount = 0
                 For intRecNum = 1 To 50
                     strPatientByomei(intRecNum) = ""

@@ -25,7 +25,7 @@ Module basORCA_SyogaiShien
     Public strNowKanjyaSex As String = ""
     ''' <summary>
     ''' Parsed with DateTime.Parse for the era boxes and the age. An unparseable value throws inside
-    ''' Print_Data and leaves the preview unchanged.
+    ''' Print_Data, which shows the error and leaves the preview unchanged.
     ''' </summary>
     Public strNowKanjyaBirthday As String = ""
     Public strNowKanjyaZip As String = ""
@@ -141,8 +141,8 @@ Module basORCA_SyogaiShien
     ''' <summary>
     ''' Builds the two-sheet opinion form for strNowkanjyaCode and strNowInputDay and hands the
     ''' result to the preview control. Returns 1 when no record matches. Otherwise it returns the
-    ''' Integer default 0, and any exception raised while filling ends the method without updating
-    ''' the preview.
+    ''' Integer default 0; an exception raised while filling shows its message and returns -1
+    ''' without updating the preview.
     ''' </summary>
     Public Function Print_Data(ByVal objVB8Rep As CellReport, ByVal strWFile As String, ByVal strWSName As String, ByVal ojbPreview As ViewerControl, ByVal strWDoc As String) As Integer
         Dim intRet As Integer
@@ -888,7 +888,7 @@ Module basORCA_SyogaiShien
                         If basAdodotnet_Access.OledbDataRdr("行動上その他").ToString.Trim() = "1" Then
                             .Cell("AL11").Value = strCheckChar
                         End If
-                        .Cell("U98").Value = basAdodotnet_Access.OledbDataRdr("行動上その他内容").ToString
+                        .Cell("AP11").Value = basAdodotnet_Access.OledbDataRdr("行動上その他内容").ToString
 
 
                         '（１７）　精神症状判定時期
@@ -1318,7 +1318,8 @@ Module basORCA_SyogaiShien
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "エラー発生", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Return -1
         End Try
 
     End Function

@@ -19,8 +19,14 @@ Public Class SslStreamCreator7
 
         Dim validationCallback As RemoteCertificateValidationCallback = New RemoteCertificateValidationCallback(AddressOf ConnectionRemoteCertificateValidationCallback)
 
-        Dim sslStream As SslStream = New SslStream(tcpClient.GetStream(), True, validationCallback)
-        sslStream.AuthenticateAsClient(RemoteHost)
+        ' The stream owns the connection: disposing it closes the socket, and so does a failed handshake.
+        Dim sslStream As SslStream = New SslStream(tcpClient.GetStream(), False, validationCallback)
+        Try
+            sslStream.AuthenticateAsClient(RemoteHost)
+        Catch
+            tcpClient.Close()
+            Throw
+        End Try
 
         Return sslStream
     End Function

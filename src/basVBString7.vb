@@ -4,7 +4,7 @@ Imports System.Text
 Module basVBString7
     '"文字列を左からバイト単位で取得する"
     Public Function GARROLIO_LeftB(ByVal stTarget As String, ByVal iByteSize As Integer) As String
-        Return System.Text.Encoding.GetEncoding("Shift_JIS").GetString(System.Text.Encoding.GetEncoding("Shift_JIS").GetBytes(stTarget), 0, iByteSize)
+        Return System.Text.Encoding.GetEncoding("Shift_JIS").GetString(System.Text.Encoding.GetEncoding("Shift_JIS").GetBytes(stTarget), 0, Math.Min(iByteSize, GARROLIO_LenB(stTarget)))
     End Function
 
     '"文字列のバイト数を取得する"
@@ -19,7 +19,7 @@ Module basVBString7
 
     '"文字列を指定位置からバイト単位で取得する"
     Public Function GARROLIO_MidB(ByVal stTarget As String, ByVal iStart As Integer, ByVal iByteSize As Integer) As String
-        Return System.Text.Encoding.GetEncoding("Shift_JIS").GetString(System.Text.Encoding.GetEncoding("Shift_JIS").GetBytes(stTarget), iStart - 1, iByteSize)
+        Return System.Text.Encoding.GetEncoding("Shift_JIS").GetString(System.Text.Encoding.GetEncoding("Shift_JIS").GetBytes(stTarget), iStart - 1, Math.Min(iByteSize, GARROLIO_LenB(stTarget) - iStart + 1))
     End Function
 
     '"文字列を右からバイト単位で取得する"

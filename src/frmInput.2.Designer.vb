@@ -3031,7 +3031,7 @@ Partial Class frmInput
         Me.chkShinkei3.Name = "chkShinkei3"
         Me.chkShinkei3.Size = New System.Drawing.Size(86, 19)
         Me.chkShinkei3.TabIndex = 3
-        Me.chkShinkei3.Text = "記憶障害"
+        Me.chkShinkei3.Text = "注意障害"
         Me.chkShinkei3.UseVisualStyleBackColor = True
         '
         'Label57

@@ -61,6 +61,7 @@ Public Class frmPrint
                 'ビューアの印刷を許可する
                 Me.ViewerControl1.SaveKind = AdvanceSoftware.VBReport8.SaveKind.Save
             Catch ex As Exception
+                MessageBox.Show(ex.Message, "エラー発生", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             End Try
 
         End With

@@ -49,6 +49,7 @@ Public Class DatabaseTests
             Assert.True(f.optKikiudeR.Checked)
             Assert.Equal(#11/30/2026#, f.txtShinsatuDay.Value)
             Assert.Equal({"高血圧症", "2015/04/01", "安定", "170.5"}, {f.txtByomei1.Text, f.txtByomeiDay1.Text, f.txtAntei.Text, f.txtShintyo.Text})
+            Assert.Equal("注意障害", f.chkShinkei3.Text)   ' the box saved as 精神神経注意障害
 
             f.txtAntei.Text = "やや安定"
             f.chkNaika.Checked = True
@@ -181,6 +182,16 @@ Public Class DatabaseTests
         Execute_Query_OleDB("SELECT 患者番号 FROM 発行情報 WHERE 患者番号='102'", 1)
         Assert.True(OledbDataRdr.Read())
         DB_Close_ACCESS2010()
+    End Sub
+
+    <Fact>
+    Public Sub Second_query_reads_into_its_own_reader_and_leaves_the_first()
+        Execute_Query_OleDB("SELECT 氏名 FROM 発行情報 WHERE 患者番号='102'", 1)
+        OledbConn2 = OledbConn
+        OledbCmd2 = OledbCmd
+        Assert.Equal(0, Execute_Query_OleDB2("SELECT 氏名 FROM 発行情報 WHERE 患者番号='101'", 1))
+        Assert.True(OledbDataRdr2.Read() AndAlso OledbDataRdr.Read())
+        Assert.Equal({"山田 太郎", "佐藤 花子"}, {OledbDataRdr2("氏名"), OledbDataRdr("氏名")})
     End Sub
 
     <Fact>

@@ -121,6 +121,34 @@ Public Class OrcaApiTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub Failed_TLS_handshake_closes_the_connection()
+        Dim listener As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 443)
+        listener.Start()
+        ' A peer that answers the client's hello with no TLS, then waits for the client to close.
+        Dim closed = Threading.Tasks.Task.Run(Function()
+                                                  Using peer = listener.AcceptTcpClient(), stream = peer.GetStream()
+                                                      Dim buffer(4095) As Byte
+                                                      stream.Read(buffer, 0, buffer.Length)
+                                                      stream.Write(Text.Encoding.ASCII.GetBytes("HTTP/1.0 400"), 0, 12)
+                                                      stream.ReadTimeout = 5000
+                                                      Dim watch = Diagnostics.Stopwatch.StartNew()
+                                                      Try
+                                                          Do While stream.Read(buffer, 0, buffer.Length) > 0
+                                                          Loop
+                                                      Catch ex As IOException
+                                                      End Try
+                                                      Return watch.ElapsedMilliseconds < 4000
+                                                  End Using
+                                              End Function)
+        Try
+            Assert.ThrowsAny(Of Exception)(Function() New SslStreamCreator7().CreateStream("localhost"))
+            Assert.True(closed.Result)
+        Finally
+            listener.Stop()
+        End Try
+    End Sub
+
 End Class
 
 ' The ORCA API stand-in on port 18000 for the tests of one class.

@@ -28,7 +28,7 @@ Public Class PrintTests
     <Fact>
     Public Sub Print_shows_the_selected_opinion_filled_in()
         AddOpinion("101", "山田 太郎", "男", "1950/04/01", "2026/12/15", "ヤマダ タロウ",
-                   "受給者番号='12345',医師名='緑川 一郎',傷病名1='高血圧症',傷病名1開始日='2015/04/01',他科内科=1,利き腕=2")
+                   "受給者番号='12345',医師名='緑川 一郎',傷病名1='高血圧症',傷病名1開始日='2015/04/01',他科内科=1,利き腕=2,行動上その他=1,行動上その他内容='収集癖'")
         AddOpinion("102", "佐藤 花子", "女", "1992/08/15", "2026/12/15", "サトウ ハナコ", "傷病名1='不眠症'")
         Dim docs As New List(Of ReportDocument)
         Using f As frmMain = StartMain()
@@ -57,6 +57,8 @@ Public Class PrintTests
         Assert.Equal(ShapeType.ShapeEllipse, first("S23").Drawing.Shapes.Single)
         Assert.False(first.ContainsKey("AE8"))
         Assert.Equal(2, docs(0).Pages.Count)
+        Dim back = docs(0).Pages(1).Cells.ToDictionary(Function(c) c.Address)
+        Assert.Equal({"レ", "収集癖"}, {back("AL11").Value, back("AP11").Value})   ' the text beside its tick
 
         Dim second = Cells(docs(1))
         Assert.Equal({"佐藤 花子", "レ", "不眠症"}, {second("E6").Value, second("AE8").Value, second("F36").Value})
@@ -78,10 +80,15 @@ Public Class PrintTests
     End Sub
 
     <Fact>
-    Public Sub No_matching_opinion_prints_nothing()
+    Public Sub No_matching_opinion_prints_nothing_and_a_birthday_that_is_no_date_shows_the_error()
         Dim doc As ReportDocument = Nothing
         Assert.Equal(1, Print("男", "S25/04/01", doc))
         Assert.Null(doc)
+        AddOpinion("101", "山田 太郎", "男", "1950/04/01", "2026/12/15", "ヤマダ タロウ")
+        Using answerer As New DialogAnswerer(DialogAnswerer.OK)
+            Assert.Equal(-1, Print("男", "", doc))
+            Assert.Single(answerer.Messages)
+        End Using
     End Sub
 
 End Class

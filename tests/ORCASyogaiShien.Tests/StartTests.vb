@@ -149,4 +149,11 @@ Public Class StartTests
         Assert.Equal(74, Age(#4/1/1950#, #4/1/2024#))
     End Sub
 
+    <Fact>
+    Public Sub Byte_cuts_stop_at_the_end_of_the_text()
+        Assert.Equal("山田", GARROLIO_LeftB("山田", 6))
+        Assert.Equal("山", GARROLIO_LeftB("山田", 2))
+        Assert.Equal("田a", GARROLIO_MidB("山田a", 3, 6))
+    End Sub
+
 End Class
