@@ -13,9 +13,9 @@ Public Class PrintTests
         Put_Sys()
     End Sub
 
-    ' The cells of the document's first page by address.
-    Private Shared Function Cells(ByVal doc As ReportDocument) As Dictionary(Of String, ReportCell)
-        Return doc.Pages(0).Cells.ToDictionary(Function(c) c.Address)
+    ' The cells of a page of the document (the first by default) by address.
+    Private Shared Function Cells(ByVal doc As ReportDocument, Optional ByVal intPage As Integer = 0) As Dictionary(Of String, ReportCell)
+        Return doc.Pages(intPage).Cells.ToDictionary(Function(c) c.Address)
     End Function
 
     Private Shared Function Print(ByVal strSex As String, ByVal strBirth As String, ByRef doc As ReportDocument) As Integer
@@ -57,7 +57,7 @@ Public Class PrintTests
         Assert.Equal(ShapeType.ShapeEllipse, first("S23").Drawing.Shapes.Single)
         Assert.False(first.ContainsKey("AE8"))
         Assert.Equal(2, docs(0).Pages.Count)
-        Dim back = docs(0).Pages(1).Cells.ToDictionary(Function(c) c.Address)
+        Dim back = Cells(docs(0), 1)
         Assert.Equal({"レ", "収集癖"}, {back("AL11").Value, back("AP11").Value})   ' the text beside its tick
 
         Dim second = Cells(docs(1))
