@@ -1,4 +1,0 @@
-Partial Class frmInput
-    Inherits System.Windows.Forms.Form
-
-End Class
