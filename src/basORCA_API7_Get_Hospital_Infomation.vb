@@ -19,7 +19,6 @@ Module basORCA_API7_Get_Hospital_Infomation
 		Dim intRet As Integer = 0
 		Dim strWBody As String = ""
 		Dim intPose As Integer = 0
-		Dim intLast As Integer = 0
 		Dim strWKey1 As String = ""
 		Dim strWKey2 As String = ""
 		Dim WResp As HttpWebResponse = Nothing
@@ -100,7 +99,6 @@ Module basORCA_API7_Get_Hospital_Infomation
 		Dim strWBody As String = ""
 		Dim WResp As HttpWebResponse = Nothing
 		Dim intPose As Integer = 0
-		Dim intLast As Integer = 0
 		Dim strWKey1 As String = ""
 		Dim strWKey2 As String = ""
 
@@ -189,7 +187,6 @@ Module basORCA_API7_Get_Hospital_Infomation
 		Dim intPose As Integer = 0
 		Dim intLast As Integer = 0
 		Dim strWKey As String = ""
-		Dim strWBuf As String = ""
 
 		Try
 			strHospitalAddress = ""

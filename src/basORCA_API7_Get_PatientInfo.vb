@@ -6,7 +6,6 @@ Imports System.Security.Cryptography.X509Certificates
 Module basORCA_API7_Get_PatientInfo
 	Public Function ORCA_API_Get_PatientInfo(ByVal strWCode As String) As String
 		Dim strRes As String = ""
-		Dim strWResponse As String = ""
 		Dim intRet As Integer = 0
 
 		Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
@@ -42,9 +41,7 @@ Module basORCA_API7_Get_PatientInfo
 	End Function
 	Public Function ORCA_API_Get_PatientInfo_Cloud(ByVal strWCode As String) As String
 		Dim strRes As String = ""
-		Dim strWResponse As String = ""
 		Dim intRet As Integer = 0
-		Dim strRet As String = ""
 
 		Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
 

@@ -12,7 +12,6 @@ Module basORCA_API7_Get_patient_Byomei
 
     '===== ORCA APIで患者病名情報取得
     Public Function ORCA_API_GetPatient_Byomei() As String
-        Dim intRtn As Integer
         Dim stResult As String = ""
         Dim strAPIResult As String = ""
         Dim iAPIStatus As Integer
@@ -22,7 +21,6 @@ Module basORCA_API7_Get_patient_Byomei
         Dim intRecNum As Integer
 
         Dim intStart As Integer
-        Dim intEnd As Integer
         Dim strTagStart As String = ""
         Dim strWResult As String = ""
 
@@ -95,7 +93,6 @@ Module basORCA_API7_Get_patient_Byomei
 
     '===== ORCA APIで患者病名情報取得
     Public Function ORCA_API_GetPatient_Byomei_Cloud() As String
-        Dim intRtn As Integer
         Dim stResult As String = ""
         Dim strAPIResult As String = ""
         Dim iAPIStatus As Integer
@@ -105,7 +102,6 @@ Module basORCA_API7_Get_patient_Byomei
         Dim intRecNum As Integer
 
         Dim intStart As Integer
-        Dim intEnd As Integer
         Dim strTagStart As String = ""
         Dim strWResult As String = ""
 
@@ -191,8 +187,6 @@ Module basORCA_API7_Get_patient_Byomei
         Dim intStart As Integer
         Dim intEnd As Integer
         Dim strTagStart As String = ""
-        Dim strWResult As String = ""
-        Dim strWData1 As String = ""
 
         Dim iSearchStart As Integer
 

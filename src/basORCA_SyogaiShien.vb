@@ -61,7 +61,6 @@ Module basORCA_SyogaiShien
     '備考：
     '******************************************************************************
     Public Function Get_Sys() As Integer
-        Dim strWork As String
         Dim intRet As Integer
 
         ' One buffer is reused for every key. Each read replaces its contents, so ToString is
@@ -145,7 +144,6 @@ Module basORCA_SyogaiShien
     ''' without updating the preview.
     ''' </summary>
     Public Function Print_Data(ByVal objVB8Rep As CellReport, ByVal strWFile As String, ByVal strWSName As String, ByVal ojbPreview As ViewerControl, ByVal strWDoc As String) As Integer
-        Dim intRet As Integer
 
         Dim strWork As String = ""
         Dim strWg As String = ""
@@ -153,9 +151,6 @@ Module basORCA_SyogaiShien
         Dim wW1 As Integer = 0
         Dim wW2 As Integer = 0
         Dim wW3 As Integer = 0
-
-        Dim wi As Integer = 0
-        Dim wj As Integer = 0
 
         Dim intRtn As Integer
         Dim strSql As String = ""
@@ -1329,7 +1324,6 @@ Module basORCA_SyogaiShien
     ''' methods for settings to round-trip.
     ''' </summary>
     Public Function Put_Sys() As Integer
-        Dim strWork As String
         Dim intRet As Integer
 
         Dim strFileName As String

@@ -132,7 +132,6 @@ Partial Public Class frmInput
     '   戻値：0=正常,不正=異常
     '------------------------------------------------------------------------------------
     Private Function Add_Data() As Integer
-        Dim i As Integer
 
         Dim ret As Integer
         Dim strSQL As String
@@ -217,7 +216,6 @@ Partial Public Class frmInput
         ' of 0, and it also returns 0 when an exception is caught. A "none" box that conflicts
         ' with detail entries never blocks the save: the user chooses which side to keep, and the
         ' other side is cleared.
-        Dim i As Integer
         Try
 
             ' This reconciliation runs before the date checks. Its prompt and any fields it clears

@@ -1,7 +1,4 @@
 Imports System.Data.OleDb
-Imports VBReport8.Document
-Imports VBReport8.CellReport
-Imports WT7
 
 Partial Public Class frmInput
     Inherits System.Windows.Forms.Form

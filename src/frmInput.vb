@@ -16,8 +16,6 @@ Partial Public Class frmInput
     Private Sub cmdORCAByomei_Click(sender As Object, e As EventArgs) Handles cmdORCAByomei.Click
 #Enable Warning IDE1006 ' 命名スタイル
 
-        Dim i As Integer = 0
-
         Dim frmORCAByomeiAPI As New frmORCAByomeiAPI
 
         frmORCAByomeiAPI.ShowInTaskbar = False

@@ -48,11 +48,7 @@ Public Class frmInputSearch
     ''' <remarks></remarks>
     Public Function Set_Data(ByVal strWWSQL As String) As Integer
         Dim IntCPMAX_ As Integer = 0
-        Dim intCnt As Integer = 0
         Dim lngCnt As Integer = 0
-        Dim strBui As String = ""
-        Dim IntMeiboKB As String = ""
-        Dim IntNewPage As Integer = 0
         Dim intRowCnt As Integer = 0
 
         Try
@@ -116,7 +112,6 @@ Public Class frmInputSearch
     ''' <returns></returns>
     ''' <remarks></remarks>
     Private Function Set_Grid() As Integer
-        Dim FormatC As New DataGridViewCheckBoxColumn
         Cursor.Current = Cursors.WaitCursor
         Try
             With dgvData

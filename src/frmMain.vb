@@ -38,7 +38,6 @@ Public Class frmMain
 
     Private Sub cmdEdit_Click(sender As Object, e As EventArgs) Handles cmdEdit.Click
 
-        Dim FuncRtn As Integer = 0
         Dim RowIdx As Integer = 0
         Dim frmSyogaiSienInputInst As frmInput
 
@@ -71,7 +70,6 @@ Public Class frmMain
 
     Private Sub cmdNew_Click(sender As Object, e As EventArgs) Handles cmdNew.Click
 
-        Dim FuncRtn As Integer = 0
         Dim strRtn As String = ""
         Dim strKekka As String = ""
         Dim strWWErrCode As String = ""
@@ -194,7 +192,6 @@ Public Class frmMain
     Private Sub cmdPrint_Click(sender As Object, e As EventArgs) Handles cmdPrint.Click
 
         Dim RowIdx As Integer = 0
-        Dim Row As Integer = 0
         Dim frmSyogaiShienPrintInst As frmPrint
 
         If dgvData.Rows.Count = 0 Then Exit Sub
@@ -390,10 +387,7 @@ Public Class frmMain
     Public Function Set_Data(ByVal strWWSQL As String) As Integer
 
         Dim FuncRtn As Integer = 0
-        Dim i As Integer = 0
-        Dim intWWKON As Integer = 0
         Dim Row As Integer = 0
-        Dim strWWHosyo As String = ""
         Dim intWWI As Integer = 0
         Dim intWWKRow As Integer = 0
 
@@ -473,10 +467,6 @@ Public Class frmMain
     End Function
 
     Private Function Set_Grid() As Integer
-
-        Dim FuncRtn As Integer = 0
-
-        Dim ColumnSample1 As New DataGridViewCheckBoxColumn
 
         Cursor.Current = Cursors.WaitCursor
 

@@ -76,8 +76,6 @@ Public Class frmORCAByomeiAPI
 
     Private Sub cmdTenki_Click(sender As Object, e As EventArgs) Handles cmdTenki.Click
 
-        Dim i As Integer = 0
-
         ' This copies whatever the boxes hold, including text typed or edited by hand, not only
         ' rows picked from the grid.
         strWByomei(1) = txtByomei1.Text
@@ -137,14 +135,9 @@ Public Class frmORCAByomeiAPI
 
     Private Function Set_Data() As Integer
 
-        Dim lngCnt As Integer = 0
         Dim lngRec As Integer = 0
         Dim lngCntOk As Integer = 0
         Dim lngGCnt As Integer = 0
-        Dim Linestr As String
-        Dim strAfter As String = ""
-        Dim lngRtn As Integer = 0
-        Dim intRtn As Integer = 0
 
         Try
 
@@ -206,8 +199,6 @@ Public Class frmORCAByomeiAPI
     End Function
 
     Private Function Set_Grid() As Integer
-
-        Dim dgvtxt As DataGridViewCheckBoxColumn = New DataGridViewCheckBoxColumn
 
         Cursor.Current = Cursors.WaitCursor
 

@@ -11,7 +11,6 @@ Public Class frmOption
     Private Sub cmdORCA_Click(sender As Object, e As EventArgs) Handles cmdORCA.Click
 
         Dim strAns As String = ""
-        Dim iRet As Integer = 0
 
         ' Three hosts and the OrcaMO proxy host use the cloud call; any other host is treated as
         ' on-premises.

@@ -13,16 +13,8 @@ Public Class frmPrint
         '------------------------------------------------------------------------
         '*** [v1.3.0] upd Start 20240815
         Dim intRet As Integer = 0
-        Dim strOut(10) As String
-        Dim strOut2(20) As String
-        Dim intRtn As Integer = 0
-
-
-        'データ取得エラー時
-        Const conDataGetErr As String = "データ取得にNGがありました"
 
         '***[v1.6.0] add Start 障害支援区分医師意見書の印刷
-        Const strBlank As String = ""
         ' Print_Data and GetDocument must both be given this same value, or the preview gets no
         ' document.
         Const conOutPutData = "障害支援区分医師意見書"
