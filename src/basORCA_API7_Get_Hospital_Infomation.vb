@@ -117,8 +117,7 @@ Module basORCA_API7_Get_Hospital_Infomation
 			Dim WData_Byte As Byte() = System.Text.Encoding.UTF8.GetBytes(strWBody)
 			Dim WReq As HttpWebRequest = DirectCast(WebRequest.Create(strWUrl), HttpWebRequest)
 			WReq.Method = "POST"
-			Dim obj_X509 As New System.Security.Cryptography.X509Certificates.X509Certificate2
-			obj_X509 = New System.Security.Cryptography.X509Certificates.X509Certificate2(basNetKyoutu7.ReadFileAsBytes(strP12FileName),
+			Dim obj_X509 As New System.Security.Cryptography.X509Certificates.X509Certificate2(basNetKyoutu7.ReadFileAsBytes(strP12FileName),
 																						  strP12Password,
 																						  X509KeyStorageFlags.MachineKeySet Or X509KeyStorageFlags.PersistKeySet)
 			WReq.ClientCertificates.Add(obj_X509)

@@ -54,8 +54,7 @@ Module basORCA_API7_Get_PatientInfo
 			Dim htmlRequest As HttpWebRequest = DirectCast(WebRequest.Create(strWUrl), HttpWebRequest)
 
 			htmlRequest.Method = "GET"
-			Dim obj_X509 As New System.Security.Cryptography.X509Certificates.X509Certificate2
-			obj_X509 = New System.Security.Cryptography.X509Certificates.X509Certificate2(basNetKyoutu7.ReadFileAsBytes(strP12FileName),
+			Dim obj_X509 As New System.Security.Cryptography.X509Certificates.X509Certificate2(basNetKyoutu7.ReadFileAsBytes(strP12FileName),
 																						  strP12Password,
 																						  X509KeyStorageFlags.MachineKeySet Or X509KeyStorageFlags.PersistKeySet)
 			htmlRequest.ClientCertificates.Add(obj_X509)

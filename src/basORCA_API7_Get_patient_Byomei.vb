@@ -12,7 +12,6 @@ Module basORCA_API7_Get_patient_Byomei
 
     '===== ORCA APIで患者病名情報取得
     Public Function ORCA_API_GetPatient_Byomei() As String
-        Dim stResult As String = ""
         Dim strAPIResult As String = ""
         Dim iAPIStatus As Integer
         Dim strURL As String
@@ -86,14 +85,11 @@ Module basORCA_API7_Get_patient_Byomei
             strAPIResult = "ERROR2"
         End Try
 
-        stResult = strAPIResult
-
-        Return stResult
+        Return strAPIResult
     End Function
 
     '===== ORCA APIで患者病名情報取得
     Public Function ORCA_API_GetPatient_Byomei_Cloud() As String
-        Dim stResult As String = ""
         Dim strAPIResult As String = ""
         Dim iAPIStatus As Integer
         Dim strURL As String
@@ -123,8 +119,7 @@ Module basORCA_API7_Get_patient_Byomei
             objReq.Method = "POST"
 
             '***** クライアントSSL認証
-            Dim p12Cert As New System.Security.Cryptography.X509Certificates.X509Certificate2()
-            p12Cert = New System.Security.Cryptography.X509Certificates.X509Certificate2(
+            Dim p12Cert As New System.Security.Cryptography.X509Certificates.X509Certificate2(
                         ReadFileAsBytes(strP12FileName),
                         strP12Password,
                         System.Security.Cryptography.X509Certificates.X509KeyStorageFlags.MachineKeySet Or System.Security.Cryptography.X509Certificates.X509KeyStorageFlags.PersistKeySet
@@ -175,8 +170,6 @@ Module basORCA_API7_Get_patient_Byomei
         Catch ex As Exception
             strAPIResult = "ERROR2"
         End Try
-
-        stResult = strAPIResult
 
         Return strAPIResult
     End Function

@@ -143,7 +143,7 @@ Module basORCA_SyogaiShien
     ''' Integer default 0; an exception raised while filling shows its message and returns -1
     ''' without updating the preview.
     ''' </summary>
-    Public Function Print_Data(ByVal objVB8Rep As CellReport, ByVal strWFile As String, ByVal strWSName As String, ByVal ojbPreview As ViewerControl, ByVal strWDoc As String) As Integer
+    Public Function Print_Data(ByVal objVB8Rep As CellReport, ByVal strWFile As String, ByVal strWSName As String, ByVal objPreview As ViewerControl, ByVal strWDoc As String) As Integer
 
         Dim strWork As String = ""
         Dim strWg As String = ""
@@ -1300,7 +1300,7 @@ Module basORCA_SyogaiShien
 
                         ' The document is fetched only after Report.End, once both pages are
                         ' closed. It is fetched by the same name passed to Report.Start.
-                        ojbPreview.Document = .GetDocument(strWDoc)
+                        objPreview.Document = .GetDocument(strWDoc)
                     End With
 
 

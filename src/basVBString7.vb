@@ -9,7 +9,7 @@ Module basVBString7
 
     '"文字列のバイト数を取得する"
     Public Function GARROLIO_LenB(ByVal stTarget As String) As Integer
-        Return System.Text.Encoding.GetEncoding("Shift_JIS").GetBytes((stTarget)).Length
+        Return System.Text.Encoding.GetEncoding("Shift_JIS").GetBytes(stTarget).Length
     End Function
 
     '"文字列の文字数を取得する"

@@ -238,7 +238,7 @@ Partial Public Class frmInput
                     ' Yes keeps "no other department" and clears every department box and the
                     ' free-text department. No unchecks the "none" box and leaves the departments
                     ' as entered.
-                    If MessageBox.Show(("他科受診無しの指定で診療科指定があります。" & vbCrLf & "他科受診無しを優先しますか？"), "他科受診無し確認", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
+                    If MessageBox.Show("他科受診無しの指定で診療科指定があります。" & vbCrLf & "他科受診無しを優先しますか？", "他科受診無し確認", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
                         chkNaika.Checked = False
                         chkSeishin.Checked = False
                         chkGeka.Checked = False
@@ -330,7 +330,7 @@ Partial Public Class frmInput
             ' set.
             If chkShishi.Checked = True Then
                 If txtShishiBui.Text.Length > 0 Then
-                    If MessageBox.Show(("四肢欠損無しの指定で欠損部位の指定があります。" & vbCrLf & "四肢欠損無しを優先しますか？"), "四肢欠損無し確認", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
+                    If MessageBox.Show("四肢欠損無しの指定で欠損部位の指定があります。" & vbCrLf & "四肢欠損無しを優先しますか？", "四肢欠損無し確認", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
                         txtShishiBui.Text = ""
                     Else
                         chkShishi.Checked = False
@@ -358,7 +358,7 @@ Partial Public Class frmInput
                     optMahiOther2.Checked = True OrElse _
                     optMahiOther3.Checked = True Then
 
-                    If MessageBox.Show(("麻痺無しの指定で麻痺関連の指定があります。" & vbCrLf & "麻痺無しを優先しますか？"), "麻痺無し確認", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
+                    If MessageBox.Show("麻痺無しの指定で麻痺関連の指定があります。" & vbCrLf & "麻痺無しを優先しますか？", "麻痺無し確認", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
                         ' Setting each option button to False leaves its group with no selection,
                         ' which is how "not entered" is held. This clearing list must cover every
                         ' control in the condition above, or a detail left set would survive a Yes
@@ -395,7 +395,7 @@ Partial Public Class frmInput
                     optKinryokuTeika2.Checked = True OrElse _
                     optKinryokuTeika3.Checked = True Then
 
-                    If MessageBox.Show(("筋力の低下無しの指定で筋力の低下関連の指定があります。" & vbCrLf & "筋力の低下無しを優先しますか？"), "筋力の低下無し確認", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
+                    If MessageBox.Show("筋力の低下無しの指定で筋力の低下関連の指定があります。" & vbCrLf & "筋力の低下無しを優先しますか？", "筋力の低下無し確認", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
                         txtKinryokuBui.Text = ""
                         optKinryoku1.Checked = False
                         optKinryoku2.Checked = False
@@ -441,7 +441,7 @@ Partial Public Class frmInput
                     optKansetuOther2.Checked = True OrElse
                     optKansetuOther3.Checked = True Then
 
-                    If MessageBox.Show(("関節の拘縮無しの指定で関節の拘縮関連の指定があります。" & vbCrLf & "関節の拘縮無しを優先しますか？"), "関節の拘縮無し確認", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
+                    If MessageBox.Show("関節の拘縮無しの指定で関節の拘縮関連の指定があります。" & vbCrLf & "関節の拘縮無しを優先しますか？", "関節の拘縮無し確認", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
                         optKataR1.Checked = False
                         optKataR2.Checked = False
                         optKataR3.Checked = False
@@ -486,7 +486,7 @@ Partial Public Class frmInput
                     optKansetuItamiKeika2.Checked = True OrElse _
                     optKansetuItamiKeika3.Checked = True Then
 
-                    If MessageBox.Show(("関節の痛み無しの指定で関節の痛み関連の指定があります。" & vbCrLf & "関節の痛み無しを優先しますか？"), "関節の痛み無し確認", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
+                    If MessageBox.Show("関節の痛み無しの指定で関節の痛み関連の指定があります。" & vbCrLf & "関節の痛み無しを優先しますか？", "関節の痛み無し確認", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
                         txtKansetuItamiBui.Text = ""
                         optKansetuItami1.Checked = False
                         optKansetuItami2.Checked = False
@@ -514,7 +514,7 @@ Partial Public Class frmInput
                     optShittyoLD2.Checked = True OrElse _
                     optShittyoLD3.Checked = True Then
 
-                    If MessageBox.Show(("失調・不随意運動無しの指定で失調・不随意運動関連の指定があります。" & vbCrLf & "失調・不随意運動無しを優先しますか？"), "失調・不随意運動無し確認", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
+                    If MessageBox.Show("失調・不随意運動無しの指定で失調・不随意運動関連の指定があります。" & vbCrLf & "失調・不随意運動無しを優先しますか？", "失調・不随意運動無し確認", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
                         optShittyoRU1.Checked = False
                         optShittyoRU2.Checked = False
                         optShittyoRU3.Checked = False
@@ -539,7 +539,7 @@ Partial Public Class frmInput
                     optJyokuso2.Checked = True OrElse _
                     optJyokuso3.Checked = True Then
 
-                    If MessageBox.Show(("褥瘡無しの指定で褥瘡関連の指定があります。" & vbCrLf & "褥瘡無しを優先しますか？"), "褥瘡無し確認", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
+                    If MessageBox.Show("褥瘡無しの指定で褥瘡関連の指定があります。" & vbCrLf & "褥瘡無しを優先しますか？", "褥瘡無し確認", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
                         txtJyokusoBui.Text = ""
                         optJyokuso1.Checked = False
                         optJyokuso2.Checked = False
@@ -556,7 +556,7 @@ Partial Public Class frmInput
                     optHifu2.Checked = True OrElse _
                     optHifu3.Checked = True Then
 
-                    If MessageBox.Show(("その他の皮膚疾患無しの指定でその他の皮膚疾患関連の指定があります。" & vbCrLf & "その他の皮膚疾患無しを優先しますか？"), "その他の皮膚疾患無し確認", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
+                    If MessageBox.Show("その他の皮膚疾患無しの指定でその他の皮膚疾患関連の指定があります。" & vbCrLf & "その他の皮膚疾患無しを優先しますか？", "その他の皮膚疾患無し確認", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
                         txtHifuBui.Text = ""
                         optHifu1.Checked = False
                         optHifu2.Checked = False
@@ -581,7 +581,7 @@ Partial Public Class frmInput
                     chkKodo11.Checked = True OrElse _
                     txtKodoOther.Text.Length > 0 Then
 
-                    If MessageBox.Show(("行動上の障害無しの指定で、行動上の障害関連の指定があります。" & vbCrLf & "行動上の障害無しを優先しますか？"), "行動上の障害無し確認", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
+                    If MessageBox.Show("行動上の障害無しの指定で、行動上の障害関連の指定があります。" & vbCrLf & "行動上の障害無しを優先しますか？", "行動上の障害無し確認", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
                         chkKodo1.Checked = False
                         chkKodo2.Checked = False
                         chkKodo3.Checked = False
@@ -618,7 +618,7 @@ Partial Public Class frmInput
 
                     ' Yes also clears optSenmonka1 and txtSenmonka, because they count as
                     ' neurological details alongside the symptom boxes.
-                    If MessageBox.Show(("精神・神経症状無しの指定で、精神・神経症状関連の指定があります。" & vbCrLf & "精神・神経症状無しを優先しますか？"), "精神・神経症状無し確認", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
+                    If MessageBox.Show("精神・神経症状無しの指定で、精神・神経症状関連の指定があります。" & vbCrLf & "精神・神経症状無しを優先しますか？", "精神・神経症状無し確認", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
                         chkShinkei1.Checked = False
                         chkShinkei2.Checked = False
                         chkShinkei4.Checked = False
@@ -652,7 +652,7 @@ Partial Public Class frmInput
                     chkIryo13.Checked = True OrElse _
                     chkIryo14.Checked = True Then
 
-                    If MessageBox.Show(("特別な医療無しの指定で、特別な医療関連の指定があります。" & vbCrLf & "特別な医療無しを優先しますか？"), "特別な医療無し確認", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
+                    If MessageBox.Show("特別な医療無しの指定で、特別な医療関連の指定があります。" & vbCrLf & "特別な医療無しを優先しますか？", "特別な医療無し確認", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
                         chkIryo1.Checked = False
                         chkIryo2.Checked = False
                         chkIryo3.Checked = False

@@ -39,7 +39,7 @@ Public Class frmMain
     Private Sub cmdEdit_Click(sender As Object, e As EventArgs) Handles cmdEdit.Click
 
         Dim RowIdx As Integer = 0
-        Dim frmSyogaiSienInputInst As frmInput
+        Dim frmSyogaiShienInputInst As frmInput
 
         If dgvData.Rows.Count = 0 Then Exit Sub
 
@@ -58,9 +58,9 @@ Public Class frmMain
 
         intNewData = 0
 
-        frmSyogaiSienInputInst = New frmInput
-        frmSyogaiSienInputInst.ShowDialog(Me)
-        frmSyogaiSienInputInst.Dispose()
+        frmSyogaiShienInputInst = New frmInput
+        frmSyogaiShienInputInst.ShowDialog(Me)
+        frmSyogaiShienInputInst.Dispose()
 
     End Sub
 

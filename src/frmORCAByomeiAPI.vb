@@ -116,7 +116,7 @@ Public Class frmORCAByomeiAPI
         '-----------------------------------------
         '　　　　　　ＣＬＯＵＤ版対応
         '-----------------------------------------
-        If Not (strORCA_HOST <> "ap-proxy.orca-ng.org" AndAlso strORCA_HOST <> "sms.orca-ng.org" AndAlso strORCA_HOST <> "sms.orca.orcamo.jp/rpc/") OrElse strORCA_HOST = "ap-proxy.glorca.orcamo.jp" Then
+        If strORCA_HOST = "ap-proxy.orca-ng.org" OrElse strORCA_HOST = "sms.orca-ng.org" OrElse strORCA_HOST = "sms.orca.orcamo.jp/rpc/" OrElse strORCA_HOST = "ap-proxy.glorca.orcamo.jp" Then
             ' The cloud interface is used when the host is one of the listed cloud hosts; any
             ' other host uses the on-premise interface.
             strResultCode = ORCA_API_GetPatient_Byomei_Cloud()
