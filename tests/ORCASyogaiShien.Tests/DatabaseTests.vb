@@ -1,5 +1,5 @@
-' Search, edit, save, phrase picker, delete and backup (J2, J4, J5, J7, J8, J10) on a database made
-' from the shipped schema, and the Access SQL rules they rest on.
+' Search, edit, save, phrase picker, delete and backup on a database made from the shipped
+' schema, and the Access SQL rules they rest on.
 Public Class DatabaseTests
 
     Public Sub New()

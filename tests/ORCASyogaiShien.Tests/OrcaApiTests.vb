@@ -1,4 +1,4 @@
-' New opinion from an ORCA patient, disease import and clinic data (J3, J6, J11's ORCA button)
+' New opinion from an ORCA patient, disease import and clinic data (the options' ORCA button)
 ' against the ORCA API stand-in started here, and their error paths.
 Public Class OrcaApiTests
     Implements IClassFixture(Of OrcaServerFixture)

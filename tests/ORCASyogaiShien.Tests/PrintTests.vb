@@ -1,6 +1,6 @@
 Imports AdvanceSoftware.VBReport8
 
-' Printing an opinion (J9): Print_Data fills the form through the VB-Report stand-in.
+' Printing an opinion: Print_Data fills the form through the VB-Report stand-in.
 Public Class PrintTests
 
     Public Sub New()

@@ -1,6 +1,6 @@
 Imports System.Text
 
-' Start, trial, settings dialogs and the help menu (J1, J11, J12, J13), and the rules they rest on.
+' Start, trial, settings dialogs and the help menu, and the rules they rest on.
 Public Class StartTests
 
     Public Sub New()
