@@ -10,8 +10,8 @@ Public Class DatabaseTests
         AddOpinion("102", "佐藤 花子", "女", "1992/08/15", "2026/12/10", "サトウ ハナコ", "症状としての安定性='不安定'")
     End Sub
 
-    Private Shared Function GridColumn(ByVal f As frmMain, ByVal intColumn As Integer) As String()
-        Return f.dgvData.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(intColumn).Value.ToString).ToArray
+    Private Shared Function GridColumn(ByVal grid As DataGridView, ByVal intColumn As Integer) As String()
+        Return grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(intColumn).Value.ToString).ToArray
     End Function
 
     <Fact>
@@ -21,7 +21,7 @@ Public Class DatabaseTests
             f.chkJyogai.Checked = True
             f.optSort2.Checked = True
             Raise(f, "cmdSearch_Click")
-            Assert.Equal({"2026/12/01", "2026/12/10"}, GridColumn(f, 4))
+            Assert.Equal({"2026/12/01", "2026/12/10"}, GridColumn(f.dgvData, 4))
             Assert.Equal("S25/04/01", f.dgvData.Rows(0).Cells(3).Value)
             Assert.Equal("検索結果  2件", f.GroupBox2.Text)
 
@@ -30,7 +30,7 @@ Public Class DatabaseTests
             f.txtInputDay.Value = #12/10/2026#
             f.optSort1.Checked = True
             Raise(f, "cmdSearch_Click")
-            Assert.Equal({"サトウ ハナコ", "ヤマダ タロウ"}, GridColumn(f, 5))
+            Assert.Equal({"サトウ ハナコ", "ヤマダ タロウ"}, GridColumn(f.dgvData, 5))
 
             f.txtSCode.Text = "103"
             Raise(f, "cmdSearch_Click")
@@ -134,7 +134,7 @@ Public Class DatabaseTests
             f.Show()
             Using New DialogAnswerer(Sub(d)
                                          Dim search As frmInputSearch = CType(d, frmInputSearch)
-                                         rows = search.dgvData.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(0).Value.ToString).ToArray
+                                         rows = GridColumn(search.dgvData, 0)
                                          strTitle = search.GroupBox1.Text
                                          search.dgvData.CurrentCell = search.dgvData.Rows(1).Cells(0)
                                          Raise(search, "cmdTenki_Click")
@@ -166,7 +166,7 @@ Public Class DatabaseTests
             End Using
             Assert.Equal(1, f.dgvData.Rows.Count)
             Raise(f, "cmdSearch_Click")
-            Assert.Equal({"2026/12/10"}, GridColumn(f, 4))
+            Assert.Equal({"2026/12/10"}, GridColumn(f.dgvData, 4))
         End Using
     End Sub
 

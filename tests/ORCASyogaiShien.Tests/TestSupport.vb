@@ -78,7 +78,7 @@ Friend Module TestSupport
         Dim strFile As String = Path.Combine(Get_AppPath2(), "ORCA_SyogaiShien.accdb")
         DB_Close_ACCESS2010()
         File.WriteAllBytes(strFile, {})
-        strConnectionStringAccess2010 = Create_Connection_Access2010(Get_AppPath2() & "\ORCA_SyogaiShien.accdb", "")
+        strConnectionStringAccess2010 = Create_Connection_Access2010(strFile, "")
         Assert.Equal(0, DB_Open_ACCESS2010())
         Assert.Equal(0, Execute_Query_OleDB(File.ReadAllText(Path.Combine(Get_AppPath2(), "ORCA_SyogaiShien.sql")), 0))
         DB_Close_ACCESS2010()
